@@ -176,10 +176,10 @@ Public Class Form1
     Private Sub AxShockwaveFlash3_FSCommand(ByVal sender As Object, ByVal e As AxShockwaveFlashObjects._IShockwaveFlashEvents_FSCommandEvent) Handles AxShockwaveFlash3.FSCommand
         st = 0
         If e.args = "end" Then
-            f2 = 1
+            f3 = 1
             br(2) = 1
         ElseIf e.args = "fin" Then
-            f2 = 0
+            f3 = 0
             br(2) = 0
         End If
     End Sub
