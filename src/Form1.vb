@@ -52,7 +52,6 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
-        Dim ua As String
         ' Each path field starts as Application.StartupPath and gets its file part appended here,
         ' once per form instance.
         sta &= "\sotuken\アイコン\ti.swf"
@@ -129,12 +128,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
 
-        Dim w, h As Integer
-        w = gb1.Width
-        h = gb1.Height
         gb1.Size = New Size(Me.Width - 256, Me.Height - 214)
-        w = gb1.Width - w
-        h = gb1.Height - h
     End Sub
 
     ''' <summary>
