@@ -135,7 +135,7 @@ Public Class Form1
     ''' Rebuilds the clip rectangle from the window's current position, so the pointer stays inside
     ''' it after the window moves.
     ''' </summary>
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseMove
+    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseMove
 
         Dim rct As New Rectangle(Me.Location, Me.Size)
         Cursor.Clip = rct
